@@ -175,7 +175,7 @@ Namespace RubricaLannobexDataSetTableAdapters
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM [Anagrafica] WHERE (([IDAnagrafica] = @Original_IDAnagrafica) AND (("& _ 
-                "(@IsNull_Codice_Gestionale = 1 AND [Codice_Gestionale] IS NULL) OR ([Codice_Gest"& _ 
+                "@IsNull_Codice_Gestionale = 1 AND [Codice_Gestionale] IS NULL) OR ([Codice_Gest"& _ 
                 "ionale] = @Original_Codice_Gestionale)) AND ([Nominativo] = @Original_Nominativo"& _ 
                 ") AND ((@IsNull_Indirizzo = 1 AND [Indirizzo] IS NULL) OR ([Indirizzo] = @Origin"& _ 
                 "al_Indirizzo)) AND ((@IsNull_Indirizzo_1 = 1 AND [Indirizzo_1] IS NULL) OR ([Ind"& _ 
