@@ -115,7 +115,10 @@ Namespace Janus.Windows.GridEX
             AddHandler Grid.MouseUp, Sub(s, e) dragging = False
             AddHandler Grid.SelectionChanged, Sub(s, e) RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             AddHandler Grid.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
-            AddHandler Grid.DataBindingComplete, Sub(s, e) ShowChildRows()
+            AddHandler Grid.DataBindingComplete, Sub(s, e)
+                                                     WatchTable(BoundTable())
+                                                     ShowChildRows()
+                                                 End Sub
             AddHandler Grid.CellBeginEdit, Sub(s, e) editedRow = RowOf(Grid.Rows(e.RowIndex).DataBoundItem)
             AddHandler Grid.Leave, AddressOf Grid_Leave
             AddHandler addLink.LinkClicked, Sub(s, e) AddRow()

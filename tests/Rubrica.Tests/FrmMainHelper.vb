@@ -1,0 +1,74 @@
+' What the tests through frmMain share: the form opened on the test database, the message boxes it shows
+' closed and counted, standard output captured, a drop of grid rows as the user's drag makes it.
+Imports System.Reflection
+Imports Janus.Windows.GridEX
+
+Public Module FrmMainHelper
+
+    Public ReadOnly Property UtenteCorrente As String
+        Get
+            Return Environment.UserDomainName & "\" & Environment.UserName
+        End Get
+    End Property
+
+    ' Opens frmMain shown on the test database; its user is the admin (every right) unless another
+    ' AdminName is given.
+    Public Function Apri(Optional adminName As String = Nothing) As Rubrica.frmMain
+        Rubrica.My.MySettings.Default("AdminName") = If(adminName, UtenteCorrente)
+        Dim form As New Rubrica.frmMain()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ' Runs the action and closes every message box it shows (under Mono a MsgBox is a form among
+    ' Application.OpenForms); returns how many there were.
+    Public Function ChiudiMessaggi(action As Action) As Integer
+        Dim count = 0
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+                        count += 1
+                        box.Close()
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
+        Return count
+    End Function
+
+    ' What the action writes to standard output.
+    Public Function Output(action As Action) As String
+        Dim previous = Console.Out
+        Dim writer As New IO.StringWriter()
+        Console.SetOut(writer)
+        Try
+            action()
+        Finally
+            Console.SetOut(previous)
+        End Try
+        Return writer.ToString()
+    End Function
+
+    ' Selects the shown rows of a grid whose Nominativo is one of nomi.
+    Public Sub Seleziona(grid As GridEX, ParamArray nomi() As String)
+        grid.SelectedItems.Clear()
+        For Each riga In grid.GetRows().Where(Function(r) nomi.Contains(r.Cells("Nominativo").Value.ToString()))
+            grid.SelectedItems.Add(riga.Position)
+        Next
+    End Sub
+
+    ' Drops the rows selected in source on target, with the data the user's drag carries.
+    Public Sub Trascina(source As GridEX, target As GridEX)
+        Dim args As New DragEventArgs(New DataObject(source.SelectedItems), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args})
+    End Sub
+
+    ' The text of the shown rows of a grid in one column.
+    Public Function Colonna(grid As GridEX, key As String) As String()
+        Return grid.GetRows().Select(Function(r) r.Cells(key).Value.ToString()).ToArray()
+    End Function
+
+End Module
