@@ -57,7 +57,7 @@ Namespace Janus.Windows.FilterEditor
             If grid Is Nothing Then Return
             cboColumn.DisplayMember = "Caption"
             cboColumn.ValueMember = "Key"
-            cboColumn.DataSource = grid.RootTable.Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.Position).ToList()
+            cboColumn.DataSource = grid.RootTable.VisibleColumns()
             If selected IsNot Nothing Then cboColumn.SelectedValue = selected
         End Sub
 

@@ -512,30 +512,16 @@ Namespace Janus.Windows.GridEX
         ''' <summary>Writes the columns as they are now (order, widths, visibility) as a LayoutString.</summary>
         Public Sub SaveLayoutFile(stream As IO.Stream)
             Dim writer As New IO.StreamWriter(stream, New Text.UTF8Encoding(False))
-            writer.Write(LayoutNow(Nothing, Nothing, 0).ToString())
+            Dim rootEl = TableElement("RootTable", root)
+            If root.ChildTables.Count > 0 Then rootEl.Add(TableElement("ChildTable", child))
+            writer.Write(New XElement("GridEXLayoutData", rootEl).ToString())
             writer.Flush()
         End Sub
 
-        ''' <summary>The LayoutString of the columns as they are now, optionally with one column moved.</summary>
-        Private Function LayoutNow(movedTable As GridEXTable, moved As GridEXColumn, position As Integer) As XElement
-            Dim rootEl = TableElement("RootTable", root, If(root Is movedTable, moved, Nothing), position)
-            If root.ChildTables.Count > 0 Then rootEl.Add(TableElement("ChildTable", child, If(child Is movedTable, moved, Nothing), position))
-            Return New XElement("GridEXLayoutData", rootEl)
-        End Function
-
-        Friend Sub MoveColumn(table As GridEXTable, column As GridEXColumn, position As Integer)
-            ApplyLayout(LayoutNow(table, column, position).ToString())
-        End Sub
-
-        Private Shared Function TableElement(name As String, table As GridEXTable, moved As GridEXColumn, position As Integer) As XElement
+        Private Shared Function TableElement(name As String, table As GridEXTable) As XElement
             Dim el = <x Key=<%= table.Key %> DataMember=<%= table.DataMember %>/>
             el.Name = name
-            Dim ordered = table.Columns.OrderBy(Function(col) col.Position).ToList()
-            If moved IsNot Nothing Then
-                ordered.RemoveAll(Function(col) col.Key = moved.Key)
-                ordered.Insert(Math.Max(0, Math.Min(position, ordered.Count)), moved)
-            End If
-            For Each c In ordered
+            For Each c In table.Columns.OrderBy(Function(col) col.Position)
                 el.Add(<Column Key=<%= c.Key %> DataMember=<%= c.DataMember %> Caption=<%= c.Caption %>
                            Width=<%= c.Width %> Visible=<%= c.Visible %>/>)
             Next
@@ -582,6 +568,11 @@ Namespace Janus.Windows.GridEX
                                                   Select New GridEXColumn(Me, c.Name))
             End Get
         End Property
+
+        ''' <summary>The visible columns in display order.</summary>
+        Friend Function VisibleColumns() As List(Of GridEXColumn)
+            Return Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.Position).ToList()
+        End Function
     End Class
 
     Public Class GridEXTableCollection
@@ -645,15 +636,11 @@ Namespace Janus.Windows.GridEX
             End Set
         End Property
 
-        ''' <summary>Display position. Setting it rebuilds the columns in the new order (Mono's DataGridView
-        ''' does not renumber DisplayIndex reliably).</summary>
-        Public Property Position As Integer
+        ''' <summary>Display position.</summary>
+        Public ReadOnly Property Position As Integer
             Get
                 Return Column.DisplayIndex
             End Get
-            Set(value As Integer)
-                CType(table.View.Parent, GridEX).MoveColumn(table, Me, value)
-            End Set
         End Property
     End Class
 

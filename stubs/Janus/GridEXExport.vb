@@ -22,9 +22,9 @@ Namespace Janus.Windows.GridEX.Export
         ''' <summary>A header row of the visible captions, then the shown rows in grid order, each followed by
         ''' its child rows when IncludeChildTables is set. The stream is left open.</summary>
         Public Sub Export(stream As IO.Stream)
-            Dim columns = VisibleColumns(GridEX.RootTable)
+            Dim columns = GridEX.RootTable.VisibleColumns()
             Dim childTable = If(IncludeChildTables, GridEX.RootTable.ChildTables.FirstOrDefault(), Nothing)
-            Dim childColumns = If(childTable Is Nothing, Nothing, VisibleColumns(childTable))
+            Dim childColumns = If(childTable Is Nothing, Nothing, childTable.VisibleColumns())
             Dim settings As New Xml.XmlWriterSettings With {.Indent = True, .Encoding = New Text.UTF8Encoding(False)}
             Using writer = Xml.XmlWriter.Create(stream, settings)
                 writer.WriteStartDocument()
@@ -45,10 +45,6 @@ Namespace Janus.Windows.GridEX.Export
                 writer.WriteEndDocument()
             End Using
         End Sub
-
-        Private Shared Function VisibleColumns(table As Janus.Windows.GridEX.GridEXTable) As List(Of Janus.Windows.GridEX.GridEXColumn)
-            Return table.Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.Position).ToList()
-        End Function
 
         Private Shared Sub WriteRow(writer As Xml.XmlWriter, values As IEnumerable(Of Object))
             writer.WriteStartElement("Row", Ss)
