@@ -74,9 +74,16 @@ Namespace Janus.Windows.FilterEditor
             End Select
         End Sub
 
+        ''' <summary>Ends the edit of the current row and moves to the first one before the filter changes the list:
+        ''' under Mono the controls bound to the same list would otherwise read a position past its end, and while a
+        ''' row stays in edit each value they write reloads them, losing what was typed.</summary>
         Private Sub SetFilter(expression As String)
             Dim list = TryCast(grid?.BoundList(), IBindingListView)
-            If list IsNot Nothing Then list.Filter = expression
+            If list Is Nothing Then Return
+            Dim manager = grid.BindingContext(grid.DataSource, grid.DataMember)
+            manager.EndCurrentEdit()
+            manager.Position = 0
+            list.Filter = expression
         End Sub
     End Class
 

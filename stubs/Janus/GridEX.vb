@@ -79,6 +79,7 @@ Namespace Janus.Windows.GridEX
         Private watchedTable As DataTable
         Private shownParent As Object
         Private addedRow As DataRow
+        Private openRow As DataRow 'the row added with "Aggiungi riga": its cells take typing until the grid is left
         Private ReadOnly addLink As New LinkLabel With {.Name = "lnkAggiungi", .Text = "Aggiungi riga", .Dock = DockStyle.Top, .Height = 18, .Visible = False}
 
         ''' <summary>Raised after the columns were rebuilt from a layout (the filter editor refills its list).</summary>
@@ -119,7 +120,11 @@ Namespace Janus.Windows.GridEX
                                                      WatchTable(BoundTable())
                                                      ShowChildRows()
                                                  End Sub
-            AddHandler Grid.CellBeginEdit, Sub(s, e) editedRow = RowOf(Grid.Rows(e.RowIndex).DataBoundItem)
+            AddHandler Grid.CellBeginEdit, Sub(s, e)
+                                               editedRow = RowOf(Grid.Rows(e.RowIndex).DataBoundItem)
+                                               e.Cancel = editAllowed = InheritableBoolean.False AndAlso editedRow IsNot openRow
+                                           End Sub
+            AddHandler Grid.CellContentClick, AddressOf Grid_CellContentClick
             AddHandler Grid.Leave, AddressOf Grid_Leave
             AddHandler addLink.LinkClicked, Sub(s, e) AddRow()
             Controls.Add(Grid)
@@ -148,14 +153,13 @@ Namespace Janus.Windows.GridEX
             End Set
         End Property
 
-        ''' <summary>Default and True let the user edit cells.</summary>
+        ''' <summary>Default and True let the user edit cells; False only those of a row added with "Aggiungi riga".</summary>
         Public Property AllowEdit As InheritableBoolean
             Get
                 Return editAllowed
             End Get
             Set(value As InheritableBoolean)
                 editAllowed = value
-                Grid.ReadOnly = value = InheritableBoolean.False
             End Set
         End Property
 
@@ -265,6 +269,9 @@ Namespace Janus.Windows.GridEX
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             initializing = False
             ApplyLayout(CurrentLayout?.LayoutString)
+            'A binding source still initializing has no column types yet: the columns are built again when it is ready
+            Dim pending = TryCast(source, ISupportInitializeNotification)
+            If pending IsNot Nothing AndAlso Not pending.IsInitialized Then AddHandler pending.Initialized, Sub(s, e) ApplyLayout(CurrentLayout?.LayoutString)
         End Sub
 #End Region
 
@@ -419,6 +426,7 @@ Namespace Janus.Windows.GridEX
             Dim table = BoundTable()
             If table Is Nothing Then Return
             addedRow = table.NewRow()
+            openRow = addedRow
             table.Rows.Add(addedRow)
             For Each r As DataGridViewRow In Grid.Rows
                 If RowOf(r.DataBoundItem) Is addedRow Then Row = r.Index
@@ -437,6 +445,14 @@ Namespace Janus.Windows.GridEX
             End If
             If addedRow IsNot Nothing AndAlso addedRow.RowState = DataRowState.Added Then addedRow.Delete()
             addedRow = Nothing
+            openRow = Nothing
+        End Sub
+
+        ''' <summary>A click on a check box writes its row at once.</summary>
+        Private Sub Grid_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+            If Not TypeOf Grid.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
+            Grid.EndEdit()
+            Grid.BindingContext(source, member).EndCurrentEdit()
         End Sub
 
         Private Shared Function RowOf(item As Object) As DataRow
@@ -481,6 +497,8 @@ Namespace Janus.Windows.GridEX
 #Region "Mouse, drag and events from the inner grids"
         Private Sub Inner_MouseDown(sender As Object, e As MouseEventArgs)
             Dim inner = CType(sender, Control)
+            'Under Mono a click that ends the cell edit of another grid leaves the focus nowhere
+            inner.Focus()
             dragStart = e.Location
             dragging = sender Is Grid AndAlso e.Button = MouseButtons.Left AndAlso
                        Grid.HitTest(e.X, e.Y).Type = DataGridViewHitTestType.Cell

@@ -1,4 +1,4 @@
-' frmMain's start (issue 4), its two views' filter editors and Aggiorna (issue 7).
+' frmMain's start (issue 4), its two views' filter editors (issues 7, 18) and Aggiorna (issue 7).
 Imports MySqlConnector
 
 Public Class FrmMainAvvioTests
@@ -69,16 +69,31 @@ Public Class FrmMainAvvioTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub FilterEditor2FiltersTheCompaniesOfVistaAziendaContatti()
+    'Dati Azienda shares the list of Vista Azienda/Contatti: from the first company or from a later one, the
+    'company clicked after Applica is the one Salva writes
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub FilterEditor2FiltersTheCompaniesOfVistaAziendaContattiAndTheOneClickedIsSaved(dallUltima As Boolean)
         SeedRubrica()
 
         Using form = Apri()
+            form.TabRubrica.SelectedTab = form.uiTabAzienda
+            If dallUltima Then form.BindingNavigatorMoveLastItem1.PerformClick()
             form.TabRubrica.SelectedTab = form.uiTabPageRubrica
-            Applica(form.FilterEditor2, "Nominativo", "Rossi Srl")
-
-            Assert.Equal({"Rossi Srl"}, Colonna(form.grdRubrica, "Nominativo"))
+            Dim rimuovi = Applica(form.FilterEditor2, "Localita", "Torino")
+            Assert.Equal({"Bianchi Spa"}, Colonna(form.grdRubrica, "Nominativo"))
             Assert.Equal(4, form.grdAziendaContatto.RowCount)
+
+            CliccaCella(form.grdRubrica, 0, "Nominativo")
+            form.TabRubrica.SelectedTab = form.uiTabAzienda
+            form.Telefono_2TextBox.Text = "02 555 0299"
+            form.SalvaAzienda.PerformClick()
+            Assert.Equal("02 555 0299", TestDb.Scalar("SELECT Telefono_2 FROM Anagrafica WHERE Nominativo = 'Bianchi Spa'"))
+
+            form.TabRubrica.SelectedTab = form.uiTabPageRubrica
+            rimuovi.PerformClick()
+            Assert.Equal(2, form.grdRubrica.RowCount)
         End Using
     End Sub
 

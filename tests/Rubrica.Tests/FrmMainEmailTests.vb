@@ -1,4 +1,5 @@
-' The Email panel through frmMain (issue 12): rows dropped on To / CC / CCN, the mail opened in Outlook.
+' The Email panel through frmMain (issues 12, 16): rows dropped on To / CC / CCN, removed with Delete or typed in
+' an added row, the mail opened in Outlook.
 Public Class FrmMainEmailTests
 
     <Fact>
@@ -24,6 +25,42 @@ Public Class FrmMainEmailTests
             Assert.Contains("To: mario@rossi.example; ufficio@bianchi.example", mail)
             Assert.Contains("CC: " & vbLf, mail.Replace(vbCrLf, vbLf))
             Assert.Contains("BCC: mario@rossi.example", mail)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesARecipientAndAnAddedRowTakesTheTypedOne()
+        TestDb.Reset()
+        Dim rossi = TestDb.AddAzienda("Rossi Srl")
+        TestDb.AddContatto("Mario Rossi", rossi, "mario@rossi.example")
+        TestDb.AddContatto("Anna Rossi", rossi, "anna@rossi.example")
+
+        Using form = Apri()
+            'The user clicks the row, then presses it again to drag it: that press starts the edit of its cell
+            For Each nome In {"Mario Rossi", "Anna Rossi"}
+                Dim riga = Array.IndexOf(Colonna(form.grdAziendaContatto, "Nominativo"), nome)
+                CliccaCella(form.grdAziendaContatto, riga, "Nominativo")
+                CliccaCella(form.grdAziendaContatto, riga, "Nominativo")
+                Seleziona(form.grdAziendaContatto, nome)
+                Trascina(form.grdAziendaContatto, form.grdCC)
+            Next
+            CliccaCella(form.grdCC, 0, "Nominativo")
+            Premi(form, Keys.Delete)
+            Dim griglia = form.grdCC.Controls.OfType(Of DataGridView)().First()
+            Assert.False(griglia.BeginEdit(True))
+
+            Clicca(form.grdCC.Controls.Find("lnkAggiungi", True)(0), New Drawing.Point(5, 5))
+            For Each campo In {"Nominativo", "Email"}
+                griglia.CurrentCell = griglia.CurrentRow.Cells(campo)
+                Assert.True(griglia.BeginEdit(True))
+                griglia.EditingControl.Text = If(campo = "Email", "luca@bianchi.example", "Luca Bianchi")
+            Next
+            Clicca(form.grdCCN.Controls.Find("lnkAggiungi", True)(0), New Drawing.Point(5, 5))
+            Dim mail = Output(Sub() Clicca(form.btnSend, New Drawing.Point(5, 5))).Replace(vbCrLf, vbLf)
+
+            Assert.Contains("CC: anna@rossi.example; luca@bianchi.example" & vbLf, mail)
+            Assert.Contains("BCC: " & vbLf, mail)
+            Assert.Equal(0, form.grdCCN.RowCount)
         End Using
     End Sub
 

@@ -1,5 +1,4 @@
-' Permessi through frmMain (issue 13): the admin's rights and tab, the other users' rows.
-Imports System.Reflection
+' Permessi through frmMain (issues 13, 17): the admin's rights and tab, the other users' rows.
 
 Public Class FrmMainPermessiTests
 
@@ -22,14 +21,13 @@ Public Class FrmMainPermessiTests
             Assert.Equal(9, Abilitati(form).Split(","c).Length)
 
             form.TabRubrica.SelectedTab = form.UiTabPage2
-            Dim aggiungi = CType(form.grdPermessi.Controls.Find("lnkAggiungi", True)(0), LinkLabel)
-            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).
-                Invoke(aggiungi, {New LinkLabelLinkClickedEventArgs(aggiungi.Links(0))})
+            Clicca(form.grdPermessi.Controls.Find("lnkAggiungi", True)(0), New Drawing.Point(5, 5))
             Dim griglia = form.grdPermessi.Controls.OfType(Of DataGridView)().First()
             griglia.CurrentRow.Cells("UserName").Value = "DOMINIO\rossi"
             form.PermessiBindingSource.EndEdit()
+            CliccaCella(form.grdPermessi, griglia.CurrentRow.Index, "Ins")
 
-            Assert.Equal(1L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM Permessi WHERE UserName = 'DOMINIO\\rossi'")))
+            Assert.Equal(1L, CLng(TestDb.Scalar("SELECT COUNT(*) FROM Permessi WHERE UserName = 'DOMINIO\\rossi' AND Ins = 1")))
         End Using
     End Sub
 
