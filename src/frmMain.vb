@@ -9,26 +9,10 @@ Imports Janus.Windows.Common
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This is private and starts at 0. Only code inside this class can change it.
-    ''' </summary>
     Private visibilita As Integer = 0
-    ''' <summary>
-    ''' This is a public, non-constant field, so any code holding the form can reassign it. Whatever
-    ''' value it has when it is read is the one used, not necessarily this initial one.
-    ''' </summary>
     Public RemotePath As String = "http://updates.example/UpdatesFolder/Rubrica"
-    ''' <summary>
-    ''' This is public and writable like RemotePath, so the value actually read depends on any
-    ''' earlier assignment made through the form instance.
-    ''' </summary>
     Public RemoteIPPing As String = "http://ping.example"
 
-    ''' <summary>
-    ''' InitializeComponent creates and wires every WithEvents field below. Until it returns, those
-    ''' fields are Nothing, so no code placed before it may touch a control, adapter or binding
-    ''' source.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -36,12 +20,7 @@ Partial Public Class frmMain
     'Form sovrascrive il metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Try/Finally makes MyBase.Dispose run even if disposing the designer container throws, so
-        ' the form's window handle and base resources are still released.
         Try
-            ' When disposing is False the call comes from the finalizer, and other managed objects
-            ' must not be touched. components stays Nothing when the designer created nothing that
-            ' needs the container.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
@@ -53,32 +32,12 @@ Partial Public Class frmMain
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' The DesignerGenerated attribute marks this part of the class as owned by the Windows Forms
-    ''' designer, which rewrites these declarations on save. Hand edits here can be lost; declare
-    ''' new members in another part of the class.
-    ''' </summary>
     Friend WithEvents VisualStyleManager1 As Janus.Windows.Common.VisualStyleManager
-    ''' <summary>
-    ''' Because these fields are WithEvents, assigning a new instance moves every Handles clause to
-    ''' that instance and detaches the old one. Replacing a control at run time therefore keeps its
-    ''' handlers but drops the previous object's events.
-    ''' </summary>
     Friend WithEvents grdRubrica As Janus.Windows.GridEX.GridEX
     Friend WithEvents UiCommandBar1 As Janus.Windows.UI.CommandBars.UICommandBar
     Friend WithEvents btnSend As Janus.Windows.EditControls.UIButton
     Friend WithEvents grdA As Janus.Windows.GridEX.GridEX
-    ''' <summary>
-    ''' The table adapters fill and update this one typed DataSet. Every binding source bound to it
-    ''' shares the same rows, so a change made through one grid or text box shows in the others
-    ''' bound to that table.
-    ''' </summary>
     Friend WithEvents RubricaLannobexDataSet As Rubrica.RubricaLannobexDataSet
-    ''' <summary>
-    ''' TableAdapterManager sends inserts, updates and deletes through the registered adapters in
-    ''' the order the DataSet relations require. Parent rows are written before child rows, and
-    ''' child deletes go before parent deletes.
-    ''' </summary>
     Friend WithEvents TableAdapterManager As Rubrica.RubricaLannobexDataSetTableAdapters.TableAdapterManager
     Friend WithEvents CategoriaTableAdapter As Rubrica.RubricaLannobexDataSetTableAdapters.CategoriaTableAdapter
     Friend WithEvents CategoriaBindingSource As System.Windows.Forms.BindingSource
@@ -145,10 +104,6 @@ Partial Public Class frmMain
     Friend WithEvents Cellulare_4TextBox As System.Windows.Forms.TextBox
     Friend WithEvents Cellulare_3TextBox As System.Windows.Forms.TextBox
     Friend WithEvents Telefono_3TextBox As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' This is a second exporter, separate from GridEXExporter1. Each one carries its own grid and
-    ''' settings, so configuring one does not configure the other.
-    ''' </summary>
     Friend WithEvents GridEXExporter2 As Janus.Windows.GridEX.Export.GridEXExporter
     Friend WithEvents btnResetLayout As Janus.Windows.EditControls.UIButton
     Friend WithEvents UiCommandBar2 As Janus.Windows.UI.CommandBars.UICommandBar
