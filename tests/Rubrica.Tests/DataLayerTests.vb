@@ -15,7 +15,7 @@ Public Class DataLayerTests
         Return CLng(TestDb.Scalar(sql, values))
     End Function
 
-    ' ---- Anagrafica and Contatto (issue 2) ----
+    ' ---- Anagrafica and Contatto ----
 
     <Fact>
     Public Sub UpdateWritesANewCompanyWithTheKeyTheDatabaseGaveIt()
@@ -82,7 +82,7 @@ Public Class DataLayerTests
         Assert.Equal({contatto}, children.Select(Function(r) CLng(r("IDContatto"))))
     End Sub
 
-    ' ---- Lookups, AziendeContatti and Permessi (issue 3) ----
+    ' ---- Lookups, AziendeContatti and Permessi ----
 
     <Fact>
     Public Sub FillOfTheLookupTablesReturnsTheSeededRows()
@@ -142,7 +142,7 @@ Public Class DataLayerTests
         Assert.Equal(0L, Count("SELECT COUNT(*) FROM Permessi"))
     End Sub
 
-    ' ---- TableAdapterManager (issue 3) ----
+    ' ---- TableAdapterManager ----
 
     <Fact>
     Public Sub UpdateAllWritesEveryChangeParentsFirstAndChildrenFirstOnDelete()

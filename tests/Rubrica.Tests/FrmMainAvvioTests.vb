@@ -1,4 +1,4 @@
-' frmMain's start (issue 4), its two views' filter editors (issues 7, 18) and Aggiorna (issue 7).
+' frmMain's start, its two views' filter editors and Aggiorna.
 Imports MySqlConnector
 
 Public Class FrmMainAvvioTests

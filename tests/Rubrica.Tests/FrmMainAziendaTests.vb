@@ -1,4 +1,4 @@
-' Dati Azienda through frmMain: Nuova, Salva, Cancella, Aggiungi Contatto (issue 5).
+' Dati Azienda through frmMain: Nuova, Salva, Cancella, Aggiungi Contatto.
 Public Class FrmMainAziendaTests
 
     Private Shared Sub SeedLookups()

@@ -1,4 +1,4 @@
-' Cancella selezionati through frmMain (issue 11).
+' Cancella selezionati through frmMain.
 Public Class FrmMainCancellaSelezionatiTests
 
     Private Shared Function Cancellati() As String

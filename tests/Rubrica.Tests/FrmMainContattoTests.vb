@@ -1,4 +1,4 @@
-' Dati Contatto through frmMain: Nuovo, Salva, Elimina, Vedi Azienda (issue 6).
+' Dati Contatto through frmMain: Nuovo, Salva, Elimina, Vedi Azienda.
 Public Class FrmMainContattoTests
 
     Private Shared Sub Vai(form As Rubrica.frmMain, contatto As Long)

@@ -1,4 +1,4 @@
-' The Email panel through frmMain (issues 12, 16): rows dropped on To / CC / CCN, removed with Delete or typed in
+' The Email panel through frmMain: rows dropped on To / CC / CCN, removed with Delete or typed in
 ' an added row, the mail opened in Outlook.
 Public Class FrmMainEmailTests
 

@@ -1,4 +1,4 @@
-' Esporta xls through frmMain (issue 9): the view on the current tab written as SpreadsheetML.
+' Esporta xls through frmMain: the view on the current tab written as SpreadsheetML.
 Imports System.Xml.Linq
 
 Public Class FrmMainEsportaTests

@@ -1,4 +1,4 @@
-' Salva Layout, Reset Layout and Campi through frmMain (issue 8).
+' Salva Layout, Reset Layout and Campi through frmMain.
 Public Class FrmMainLayoutTests
 
     <Fact>

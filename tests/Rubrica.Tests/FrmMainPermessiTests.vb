@@ -1,4 +1,4 @@
-' Permessi through frmMain (issues 13, 17): the admin's rights and tab, the other users' rows.
+' Permessi through frmMain: the admin's rights and tab, the other users' rows.
 
 Public Class FrmMainPermessiTests
 

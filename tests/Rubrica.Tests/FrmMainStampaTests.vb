@@ -1,4 +1,4 @@
-' Stampa selezionati through frmMain (issue 10): the selected companies printed through rptListaAziende.
+' Stampa selezionati through frmMain: the selected companies printed through rptListaAziende.
 Public Class FrmMainStampaTests
 
     Private Shared Sub Seed()
